@@ -15,4 +15,10 @@ Public Class application
         Next
         DataGridView1.DataSource = matches
     End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Using settings As New formSetting
+            settings.ShowDialog()
+        End Using
+    End Sub
 End Class
