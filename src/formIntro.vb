@@ -17,8 +17,7 @@ Public Class formIntro
         ' with the splash screen timer tick, increment progress bar
         splashProgressBar.Increment(5)
 
-        ' Must equal Maximum; Increment stops at Maximum, so this value is always reached.
-        If splashProgressBar.Value = 160 Then
+        If splashProgressBar.Value = splashProgressBar.Maximum Then
             SplashTimer.Stop() '/* Stop Timming */
             '/* Load default cursor */
             Me.Cursor = Cursors.Default 
